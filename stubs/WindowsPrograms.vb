@@ -1,7 +1,7 @@
 ' Stand-in for the Windows programs that Desktop Buddy Creator starts: mspaint.exe, sndrec32.exe,
-' Wordpad.exe and explorer.exe. The build copies it under each of those names into the stubs
-' folder beside the program. It edits and shows nothing: it prints which program was asked to
-' open which file, and whether that file exists.
+' Wordpad.exe and explorer.exe. The build copies it under each of those names beside the program,
+' in its working directory. It edits and shows nothing: it prints which program was asked to open
+' which file, and whether that file exists.
 Module WindowsPrograms
     Sub Main(ByVal args As String())
         Dim program As String = IO.Path.GetFileName(Reflection.Assembly.GetEntryAssembly().Location)
