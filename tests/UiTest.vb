@@ -16,12 +16,12 @@ Public MustInherit Class UiTest
     Private WithEvents dialogTimer As New Timer With {.Interval = 50, .Enabled = True}
 
     Shared Sub New()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         IO.Directory.CreateDirectory(TempDir)
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", TempDir)
     End Sub
 
     Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Settings.Reset()
     End Sub
 
@@ -59,12 +59,52 @@ Public MustInherit Class UiTest
         Next
     End Sub
 
+    ''' <summary>
+    ''' Starts the program as its Sub Main does and takes one step a tick while it runs; returns
+    ''' when the program has ended, or closes every form and fails after 20 s.
+    ''' </summary>
+    Protected Sub RunProgram(ByVal ParamArray steps As Action())
+        Dim pending As New Queue(Of Action)(steps)
+        Dim failure As Exception = Nothing
+        Dim until As Date = Now.AddSeconds(20)
+        Using stepper As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler stepper.Tick,
+                Sub()
+                    Try
+                        If pending.Count > 0 Then pending.Dequeue()()
+                        If Now > until Then Throw New TimeoutException("the program did not end")
+                    Catch ex As Exception
+                        failure = ex
+                        stepper.Stop()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                            f.Close()
+                        Next
+                    End Try
+                End Sub
+            Global.DesktopBuddyCreator.My.MyProject.Application.Run(New String() {})
+        End Using
+        If failure IsNot Nothing Then Throw New Exception("step failed", failure)
+        Assert.Empty(pending)
+    End Sub
+
+    ''' <summary>Raises a control's or timer's event through its protected On... method.</summary>
+    Protected Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
+    End Sub
+
     ''' <summary>Writes a program that records the file it is asked to open; Recorded reads that back.</summary>
     Protected Shared Function Recorder(ByVal name As String) As String
         Dim path As String = IO.Path.Combine(TempDir, IO.Path.GetRandomFileName(), name)
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
         IO.File.WriteAllText(path, "#!/bin/sh" & vbLf & "echo ""$*"" > ""$0.args""" & vbLf)
         Process.Start("chmod", "+x " & path).WaitForExit()
+        Return path
+    End Function
+
+    ''' <summary>Puts a recorder with that name on PATH.</summary>
+    Protected Shared Function RecorderOnPath(ByVal name As String) As String
+        Dim path As String = Recorder(name)
+        Environment.SetEnvironmentVariable("PATH", IO.Path.GetDirectoryName(path) & ":" & Environment.GetEnvironmentVariable("PATH"))
         Return path
     End Function
 
@@ -80,15 +120,6 @@ Public MustInherit Class UiTest
         End While
         Return Nothing
     End Function
-
-    ''' <summary>Lets the forms' timers and messages run for the given time.</summary>
-    Protected Shared Sub Pump(ByVal milliseconds As Integer)
-        Dim until As Date = Now.AddMilliseconds(milliseconds)
-        While Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
 
     Protected Shared Function Pixel(ByVal image As Image) As Color
         Return CType(image, Bitmap).GetPixel(1, 1)
