@@ -1,0 +1,70 @@
+Public Class EditorTests
+    Inherits UiTest
+
+    <Fact>
+    Public Sub LoadShowsTheThemeAndNameSetsTheBuddysName()
+        Dim editor As Editor = Forms.Editor
+        editor.Show()
+        Assert.Equal(FilePixel("Theme.png"), Pixel(editor.BackgroundImage))
+        Answer("OK", "Zed")
+        editor.editName.PerformClick()
+        Assert.Equal("Zed", Settings.buddyName)
+        Assert.Equal("Buddy Name: Zed", editor.BuddyInfo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EachPickShowsItsPictureAndStoresItsTypeAtOnce()
+        Dim editor As Editor = Forms.Editor
+        editor.Show()
+        Dim picks = {(editor.choseHead1, "Head1", editor.displayHead, "headType"), (editor.choseHead2, "Head2", editor.displayHead, "headType"),
+                     (editor.ChoseHead3, "Head3", editor.displayHead, "headType"), (editor.choseBody1, "Body1", editor.displayBody, "bodyType"),
+                     (editor.choseBody2, "Body2", editor.displayBody, "bodyType"), (editor.choseBody3, "Body3", editor.displayBody, "bodyType"),
+                     (editor.choseLegs1, "Legs1", editor.displayLegs, "legType"), (editor.choseLegs2, "Legs2", editor.displayLegs, "legType"),
+                     (editor.choseLegs3, "Legs3", editor.displayLegs, "legType")}
+        For Each pick In picks
+            pick.Item1.PerformClick()
+            Assert.Equal(FilePixel(pick.Item2 & ".png"), Pixel(pick.Item3.BackgroundImage))
+            Assert.Equal(CInt(pick.Item2.Substring(4)), Settings(pick.Item4))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OpenShowsTheSavedPartsAndName()
+        Settings.headType = 3
+        Settings.bodyType = 1
+        Settings.legType = 2
+        Settings.buddyName = "Zed"
+        Dim editor As Editor = Forms.Editor
+        editor.Show()
+        editor.OpenToolStripMenuItem.PerformClick()
+        Assert.Equal(FilePixel("Head3.png"), Pixel(editor.displayHead.BackgroundImage))
+        Assert.Equal(FilePixel("Body1.png"), Pixel(editor.displayBody.BackgroundImage))
+        Assert.Equal(FilePixel("Legs2.png"), Pixel(editor.displayLegs.BackgroundImage))
+        Assert.Equal("Buddy Name: Zed", editor.BuddyInfo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveShowsItsMessageThenStoresThePickedFieldsNotWhatOpenRead()
+        Settings.headType = 3
+        Settings.legType = 2
+        Settings.buddyName = "Zed"
+        Dim editor As Editor = Forms.Editor
+        editor.Show()
+        editor.OpenToolStripMenuItem.PerformClick()
+        editor.choseBody2.PerformClick()
+        Answer("OK")
+        editor.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal({"Buddy Creator"}, Dialogs)
+        Assert.Equal(New Object() {0, 2, 0}, New Object() {Settings.headType, Settings.bodyType, Settings.legType})
+        Assert.Null(Settings.buddyName)
+    End Sub
+
+    <Fact>
+    Public Sub CloseGoesBackToTheMainMenu()
+        Dim editor As Editor = Forms.Editor
+        editor.Show()
+        editor.CloseToolStripMenuItem.PerformClick()
+        Assert.True(editor.IsDisposed)
+        Assert.True(Forms.MainMenu.Visible)
+    End Sub
+End Class
