@@ -13,38 +13,48 @@ Public Class DesktopBuddyTests
     <Fact>
     Public Sub LoadShowsThePartsFromFilesWithWhiteSeeThroughAndBobs()
         Settings.rLocation = False
-        Settings.headType = 2
-        Settings.bodyType = 3
-        Settings.legType = 1
-        buddy.Show()
-        Assert.Equal(FilePixel("Head2.png"), Pixel(buddy.displayHead.BackgroundImage))
-        Assert.Equal(FilePixel("Body3.png"), Pixel(buddy.displayBody.BackgroundImage))
-        Assert.Equal(FilePixel("Legs1.png"), Pixel(buddy.displayLegs.BackgroundImage))
-        Assert.Equal(Color.White, buddy.TransparencyKey)
-        Assert.True(buddy.Animate.Enabled)
-        Dim tops As Integer() = {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top}
-        Raise(buddy.Animate, "OnTick")
-        Assert.Equal(tops.Select(Function(t) t - 1), {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top})
-        Raise(buddy.Animate, "OnTick")
-        Assert.Equal(tops, {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top})
+        For t As Integer = 1 To 3
+            Settings.headType = t
+            Settings.bodyType = t
+            Settings.legType = t
+            Dim buddy As DesktopBuddy = Forms.DesktopBuddy
+            buddy.Show()
+            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(buddy.displayHead.BackgroundImage))
+            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(buddy.displayBody.BackgroundImage))
+            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(buddy.displayLegs.BackgroundImage))
+            Assert.Equal(Color.White, buddy.TransparencyKey)
+            Assert.True(buddy.Animate.Enabled)
+            Dim tops As Integer() = {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top}
+            Raise(buddy.Animate, "OnTick")
+            Assert.Equal(tops.Select(Function(top) top - 1), {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top})
+            Raise(buddy.Animate, "OnTick")
+            Assert.Equal(tops, {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top})
+            buddy.Close()
+        Next
     End Sub
 
     <Fact>
     Public Sub ClassicPackReadsEveryPartAndTheObjectFromResources()
-        Settings.headType = 3
-        Settings.bodyType = 1
-        Settings.legType = 2
-        Forms.MainMenu.Show()
+        Dim menu As MainMenu = Forms.MainMenu
+        menu.Show()
         Environment.CurrentDirectory = TempDir ' no picture files here
-        Forms.MainMenu.loadBuddy.PerformClick()
-        buddy.Show()
-        Forms.ObjectBubble.Show()
-        For Each part In {(Forms.MainMenu.displayHead.Image, buddy.displayHead.BackgroundImage, Global.DesktopBuddyCreator.My.Resources.Head3),
-                          (Forms.MainMenu.displayBody.Image, buddy.displayBody.BackgroundImage, Global.DesktopBuddyCreator.My.Resources.Body1),
-                          (Forms.MainMenu.displayLegs.Image, buddy.displayLegs.BackgroundImage, Global.DesktopBuddyCreator.My.Resources.Legs2)}
-            Assert.Equal(Pixel(part.Item3), Pixel(part.Item1))
-            Assert.Equal(Pixel(part.Item3), Pixel(part.Item2))
+        For t As Integer = 1 To 3
+            Settings.headType = t
+            Settings.bodyType = t
+            Settings.legType = t
+            menu.loadBuddy.PerformClick()
+            Dim buddy As DesktopBuddy = Forms.DesktopBuddy
+            buddy.Show()
+            For Each part In {(menu.displayHead.Image, buddy.displayHead.BackgroundImage, "Head"),
+                              (menu.displayBody.Image, buddy.displayBody.BackgroundImage, "Body"),
+                              (menu.displayLegs.Image, buddy.displayLegs.BackgroundImage, "Legs")}
+                Dim expected As Color = Pixel(Global.DesktopBuddyCreator.My.Resources.ResourceManager.GetObject(part.Item3 & t))
+                Assert.Equal(expected, Pixel(part.Item1))
+                Assert.Equal(expected, Pixel(part.Item2))
+            Next
+            buddy.Close()
         Next
+        Forms.ObjectBubble.Show()
         Assert.Equal(Pixel(Global.DesktopBuddyCreator.My.Resources._Object), Pixel(Forms.ObjectBubble.displayObject.BackgroundImage))
     End Sub
 

@@ -30,16 +30,18 @@ Public Class EditorTests
 
     <Fact>
     Public Sub OpenShowsTheSavedPartsAndName()
-        Settings.headType = 3
-        Settings.bodyType = 1
-        Settings.legType = 2
         Settings.buddyName = "Zed"
         Dim editor As Editor = Forms.Editor
         editor.Show()
-        editor.OpenToolStripMenuItem.PerformClick()
-        Assert.Equal(FilePixel("Head3.png"), Pixel(editor.displayHead.BackgroundImage))
-        Assert.Equal(FilePixel("Body1.png"), Pixel(editor.displayBody.BackgroundImage))
-        Assert.Equal(FilePixel("Legs2.png"), Pixel(editor.displayLegs.BackgroundImage))
+        For t As Integer = 1 To 3
+            Settings.headType = t
+            Settings.bodyType = t
+            Settings.legType = t
+            editor.OpenToolStripMenuItem.PerformClick()
+            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(editor.displayHead.BackgroundImage))
+            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(editor.displayBody.BackgroundImage))
+            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(editor.displayLegs.BackgroundImage))
+        Next
         Assert.Equal("Buddy Name: Zed", editor.BuddyInfo.Text)
     End Sub
 
@@ -51,11 +53,11 @@ Public Class EditorTests
         Dim editor As Editor = Forms.Editor
         editor.Show()
         editor.OpenToolStripMenuItem.PerformClick()
-        editor.choseBody2.PerformClick()
+        editor.choseBody3.PerformClick()
         Answer("OK")
         editor.SaveToolStripMenuItem.PerformClick()
         Assert.Equal({"Buddy Creator"}, Dialogs)
-        Assert.Equal(New Object() {0, 2, 0}, New Object() {Settings.headType, Settings.bodyType, Settings.legType})
+        Assert.Equal(New Object() {0, 3, 0}, New Object() {Settings.headType, Settings.bodyType, Settings.legType})
         Assert.Null(Settings.buddyName)
     End Sub
 

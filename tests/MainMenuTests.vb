@@ -14,25 +14,31 @@ Public Class MainMenuTests
     <Fact>
     Public Sub LoadBuddyShowsSavedPartsFromFilesAndName()
         Settings.rLocation = False
-        Settings.headType = 1
-        Settings.bodyType = 2
-        Settings.legType = 3
         Settings.buddyName = "Zed"
         Dim menu As MainMenu = Forms.MainMenu
         menu.Show()
-        menu.loadBuddy.PerformClick()
-        Assert.True(menu.displayHead.Visible AndAlso menu.displayLegs.Visible)
-        Assert.Equal(FilePixel("Head1.png"), Pixel(menu.displayHead.Image))
-        Assert.Equal(FilePixel("Body2.png"), Pixel(menu.displayBody.Image))
-        Assert.Equal(FilePixel("Legs3.png"), Pixel(menu.displayLegs.Image))
+        For t As Integer = 1 To 3
+            Settings.headType = t
+            Settings.bodyType = t
+            Settings.legType = t
+            menu.loadBuddy.PerformClick()
+            Assert.True(menu.displayHead.Visible AndAlso menu.displayLegs.Visible)
+            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(menu.displayHead.Image))
+            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(menu.displayBody.Image))
+            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(menu.displayLegs.Image))
+        Next
         Assert.Equal("Buddy Name: Zed", menu.nameBar.Text)
     End Sub
 
     <Fact>
     Public Sub RunBuddyShowsTheBuddyAndTheProgramKeepsRunningAfterTheMenuCloses()
-        RunProgram(Sub() Forms.MainMenu.runBuddy.PerformClick(),
+        Dim menu As MainMenu = Nothing
+        RunProgram(Sub()
+                       menu = Forms.MainMenu
+                       menu.runBuddy.PerformClick()
+                   End Sub,
                    Sub()
-                       Assert.False(Forms.MainMenu.Visible)
+                       Assert.True(menu.IsDisposed)
                        Assert.True(Forms.DesktopBuddy.Visible)
                        Forms.DesktopBuddy.Close()
                    End Sub)
