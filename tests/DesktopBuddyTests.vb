@@ -14,14 +14,10 @@ Public Class DesktopBuddyTests
     Public Sub LoadShowsThePartsFromFilesWithWhiteSeeThroughAndBobs()
         Settings.rLocation = False
         For t As Integer = 1 To 3
-            Settings.headType = t
-            Settings.bodyType = t
-            Settings.legType = t
+            SetParts(t, t, t)
             Dim buddy As DesktopBuddy = Forms.DesktopBuddy
             buddy.Show()
-            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(buddy.displayHead.BackgroundImage))
-            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(buddy.displayBody.BackgroundImage))
-            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(buddy.displayLegs.BackgroundImage))
+            AssertPartFiles(t, buddy.displayHead.BackgroundImage, buddy.displayBody.BackgroundImage, buddy.displayLegs.BackgroundImage)
             Assert.Equal(Color.White, buddy.TransparencyKey)
             Assert.True(buddy.Animate.Enabled)
             Dim tops As Integer() = {buddy.displayHead.Top, buddy.displayBody.Top, buddy.displayLegs.Top}
@@ -39,9 +35,7 @@ Public Class DesktopBuddyTests
         menu.Show()
         Environment.CurrentDirectory = TempDir ' no picture files here
         For t As Integer = 1 To 3
-            Settings.headType = t
-            Settings.bodyType = t
-            Settings.legType = t
+            SetParts(t, t, t)
             menu.loadBuddy.PerformClick()
             Dim buddy As DesktopBuddy = Forms.DesktopBuddy
             buddy.Show()
@@ -124,15 +118,21 @@ Public Class DesktopBuddyTests
         Assert.True(Forms.DebuggerMenu.Visible)
     End Sub
 
+    ''' <summary>Places the buddy at each first point, runs the gravity timer once, and expects the second.</summary>
+    Private Sub AssertGravityTickMoves(ByVal ParamArray moves As (Point, Point)())
+        For Each move In moves
+            ShowAt(move.Item1.X, move.Item1.Y)
+            Raise(buddy.Gravity, "OnTick")
+            Assert.Equal(move.Item2, buddy.DesktopLocation)
+        Next
+    End Sub
+
     <Fact>
     Public Sub GravityBringsTheBuddyDownToTheFloorOnlyWhenSet()
         Settings.gravityFloor = 400
-        ShowAt(100, 100)
-        Raise(buddy.Gravity, "OnTick")
-        Assert.Equal(New Point(100, 100), buddy.DesktopLocation)
+        AssertGravityTickMoves((New Point(100, 100), New Point(100, 100)))
         Settings.gravitySet = True
-        Raise(buddy.Gravity, "OnTick")
-        Assert.Equal(New Point(100, 400), buddy.DesktopLocation)
+        AssertGravityTickMoves((New Point(100, 100), New Point(100, 400)))
     End Sub
 
     <Fact>
@@ -140,12 +140,8 @@ Public Class DesktopBuddyTests
         Settings.warpSet = True
         Settings.warpEnd = 500
         Settings.gravityFloor = 400
-        For Each warp In {(New Point(510, 100), New Point(0, 100)), (New Point(-10, 100), New Point(500, 100)),
-                          (New Point(100, 410), New Point(100, 0)), (New Point(100, -10), New Point(100, 450))}
-            ShowAt(warp.Item1.X, warp.Item1.Y)
-            Raise(buddy.Gravity, "OnTick")
-            Assert.Equal(warp.Item2, buddy.DesktopLocation)
-        Next
+        AssertGravityTickMoves((New Point(510, 100), New Point(0, 100)), (New Point(-10, 100), New Point(500, 100)),
+                               (New Point(100, 410), New Point(100, 0)), (New Point(100, -10), New Point(100, 450)))
     End Sub
 
     <Fact>
@@ -155,12 +151,8 @@ Public Class DesktopBuddyTests
         Settings.gravityFloor = 400
         Settings.xAmount = -4
         Settings.yAmount = 0
-        For Each bound In {(New Point(510, 100), New Point(498, 100)), (New Point(-10, 100), New Point(2, 100)),
-                           (New Point(100, 403), New Point(100, 400)), (New Point(100, -3), New Point(100, 0))}
-            ShowAt(bound.Item1.X, bound.Item1.Y)
-            Raise(buddy.Gravity, "OnTick")
-            Assert.Equal(bound.Item2, buddy.DesktopLocation)
-        Next
+        AssertGravityTickMoves((New Point(510, 100), New Point(498, 100)), (New Point(-10, 100), New Point(2, 100)),
+                               (New Point(100, 403), New Point(100, 400)), (New Point(100, -3), New Point(100, 0)))
     End Sub
 
     <Fact>

@@ -34,13 +34,9 @@ Public Class EditorTests
         Dim editor As Editor = Forms.Editor
         editor.Show()
         For t As Integer = 1 To 3
-            Settings.headType = t
-            Settings.bodyType = t
-            Settings.legType = t
+            SetParts(t, t, t)
             editor.OpenToolStripMenuItem.PerformClick()
-            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(editor.displayHead.BackgroundImage))
-            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(editor.displayBody.BackgroundImage))
-            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(editor.displayLegs.BackgroundImage))
+            AssertPartFiles(t, editor.displayHead.BackgroundImage, editor.displayBody.BackgroundImage, editor.displayLegs.BackgroundImage)
         Next
         Assert.Equal("Buddy Name: Zed", editor.BuddyInfo.Text)
     End Sub

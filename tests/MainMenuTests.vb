@@ -18,14 +18,10 @@ Public Class MainMenuTests
         Dim menu As MainMenu = Forms.MainMenu
         menu.Show()
         For t As Integer = 1 To 3
-            Settings.headType = t
-            Settings.bodyType = t
-            Settings.legType = t
+            SetParts(t, t, t)
             menu.loadBuddy.PerformClick()
             Assert.True(menu.displayHead.Visible AndAlso menu.displayLegs.Visible)
-            Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(menu.displayHead.Image))
-            Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(menu.displayBody.Image))
-            Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(menu.displayLegs.Image))
+            AssertPartFiles(t, menu.displayHead.Image, menu.displayBody.Image, menu.displayLegs.Image)
         Next
         Assert.Equal("Buddy Name: Zed", menu.nameBar.Text)
     End Sub
@@ -90,9 +86,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub ResetDataClearsNameAndPartsOnlyAfterYes()
         Settings.buddyName = "Zed"
-        Settings.headType = 1
-        Settings.bodyType = 2
-        Settings.legType = 3
+        SetParts(1, 2, 3)
         Forms.MainMenu.Show()
         Answer("No")
         Forms.MainMenu.ResetToolStripMenuItem.PerformClick()

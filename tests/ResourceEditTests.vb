@@ -23,29 +23,17 @@ Public Class ResourceEditTests
     End Sub
 
     <Fact>
-    Public Sub EditOpensThePickedFileInTheEditorOfItsKind()
+    Public Sub EditOpensThePickedFileAndCreateNewAnEmptyEditorOfItsKind()
         Settings.imagePref = Recorder("painter")
         Settings.soundPref = Recorder("recorder")
         resources.Show()
-        resources.Head2ToolStripMenuItem.PerformClick()
-        resources.startEdit.PerformClick()
-        Assert.Equal("Head2.png", Recorded(Settings.imagePref))
-        resources.Voice3ToolStripMenuItem.PerformClick()
-        resources.startEdit.PerformClick()
-        Assert.Equal("BuddyVoice3.wav", Recorded(Settings.soundPref))
-    End Sub
-
-    <Fact>
-    Public Sub CreateNewOpensTheEditorOfThePickedKindEmpty()
-        Settings.imagePref = Recorder("painter")
-        Settings.soundPref = Recorder("recorder")
-        resources.Show()
-        resources.Legs1ToolStripMenuItem.PerformClick()
-        resources.replaceNew.PerformClick()
-        Assert.Equal("", Recorded(Settings.imagePref))
-        resources.BuddyObjectToolStripMenuItem.PerformClick()
-        resources.replaceNew.PerformClick()
-        Assert.Equal("", Recorded(Settings.soundPref))
+        For Each pick In {(resources.Head2ToolStripMenuItem, Settings.imagePref, "Head2.png"), (resources.Voice3ToolStripMenuItem, Settings.soundPref, "BuddyVoice3.wav")}
+            pick.Item1.PerformClick()
+            resources.startEdit.PerformClick()
+            Assert.Equal(pick.Item3, Recorded(pick.Item2))
+            resources.replaceNew.PerformClick()
+            Assert.Equal("", Recorded(pick.Item2))
+        Next
     End Sub
 
     <Fact>

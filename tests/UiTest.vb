@@ -37,6 +37,13 @@ Public MustInherit Class UiTest
         End Get
     End Property
 
+    ''' <summary>Stores the three part types.</summary>
+    Protected Shared Sub SetParts(ByVal head As Integer, ByVal body As Integer, ByVal legs As Integer)
+        Settings.headType = head
+        Settings.bodyType = body
+        Settings.legType = legs
+    End Sub
+
     ''' <summary>Answers the next dialog with its button, typing the text into its box first when given.</summary>
     Protected Sub Answer(ByVal button As String, Optional ByVal text As String = Nothing)
         answers.Enqueue({button, text})
@@ -114,7 +121,9 @@ Public MustInherit Class UiTest
         While Now < until
             If IO.File.Exists(recorderPath & ".args") Then
                 Threading.Thread.Sleep(100)
-                Return IO.File.ReadAllText(recorderPath & ".args").Trim()
+                Dim args As String = IO.File.ReadAllText(recorderPath & ".args").Trim()
+                IO.File.Delete(recorderPath & ".args")
+                Return args
             End If
             Threading.Thread.Sleep(50)
         End While
@@ -130,6 +139,13 @@ Public MustInherit Class UiTest
             Return b.GetPixel(1, 1)
         End Using
     End Function
+
+    ''' <summary>Expects the head, body and legs pictures of part type t, as in the files.</summary>
+    Protected Shared Sub AssertPartFiles(ByVal t As Integer, ByVal head As Image, ByVal body As Image, ByVal legs As Image)
+        Assert.Equal(FilePixel("Head" & t & ".png"), Pixel(head))
+        Assert.Equal(FilePixel("Body" & t & ".png"), Pixel(body))
+        Assert.Equal(FilePixel("Legs" & t & ".png"), Pixel(legs))
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         dialogTimer.Dispose()
