@@ -53,13 +53,19 @@ Public Class DebuggerMenuTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub MovementStoresAmountsAndMovesTheBuddy()
+    ''' <summary>Shows the tool box on its Movement tab and the buddy, held still.</summary>
+    Private Function ShowBuddyAndMovementTab() As DesktopBuddy
         tools.Show()
         Dim buddy As DesktopBuddy = Forms.DesktopBuddy
         buddy.Show()
         buddy.Gravity.Enabled = False
         tools.movement.SelectedTab = tools.movementTab
+        Return buddy
+    End Function
+
+    <Fact>
+    Public Sub MovementStoresAmountsAndMovesTheBuddy()
+        Dim buddy As DesktopBuddy = ShowBuddyAndMovementTab()
         tools.xAmount.Text = "6"
         tools.yAmount.Text = "4"
         tools.setMovement.PerformClick()
@@ -80,11 +86,7 @@ Public Class DebuggerMenuTests
 
     <Fact>
     Public Sub SetLocationAsksForXAndYAndIgnoresBadInput()
-        tools.Show()
-        Dim buddy As DesktopBuddy = Forms.DesktopBuddy
-        buddy.Show()
-        buddy.Gravity.Enabled = False
-        tools.movement.SelectedTab = tools.movementTab
+        Dim buddy As DesktopBuddy = ShowBuddyAndMovementTab()
         Answer("OK", "120")
         Answer("OK", "140")
         tools.setLocationB.PerformClick()
