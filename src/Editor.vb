@@ -1,6 +1,6 @@
 Public Class Editor
     ''' <summary>
-    ''' Only the pick and name handlers set these, never Open, so until a part is picked its value
+    ''' The pick and name handlers and Open set these; until a part is opened or picked its value
     ''' stays 0 and nameB stays Nothing.
     ''' </summary>
     Dim head As Integer
@@ -9,8 +9,9 @@ Public Class Editor
     Dim nameB As String
 
     Private Sub editName_Click(sender As Object, e As EventArgs) Handles editName.Click
-        ' InputBox returns an empty string on Cancel, so cancelling clears the stored name.
-        My.Settings.buddyName = InputBox("Enter the Buddy's name:", "Buddy Creator")
+        ' InputBox returns an empty string on Cancel, which keeps the stored name.
+        Dim newName As String = InputBox("Enter the Buddy's name:", "Buddy Creator")
+        If newName <> "" Then My.Settings.buddyName = newName
         BuddyInfo.Text = "Buddy Name: " & My.Settings.buddyName
         nameB = My.Settings.buddyName
     End Sub
@@ -104,11 +105,15 @@ Public Class Editor
         End Select
 
         BuddyInfo.Text = "Buddy Name: " & My.Settings.buddyName
+        head = My.Settings.headType
+        body = My.Settings.bodyType
+        legs = My.Settings.legType
+        nameB = My.Settings.buddyName
     End Sub
     
     ''' <summary>
-    ''' This copies the fields, not the current settings, so saving after Open without new picks
-    ''' stores 0 for each part and Nothing for the name.
+    ''' This copies the fields, which Open and the picks set, so saving after Open keeps the opened
+    ''' parts and name.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         MessageBox.Show("Buddy Saved", "Buddy Creator", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -116,6 +121,14 @@ Public Class Editor
         My.Settings.bodyType = body
         My.Settings.legType = legs
         My.Settings.buddyName = nameB
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the picture that a pick or Open replaces, which frees its file.
+    ''' </summary>
+    Private Sub display_BackgroundImageChanged(sender As Object, e As EventArgs) Handles displayHead.BackgroundImageChanged, displayBody.BackgroundImageChanged, displayLegs.BackgroundImageChanged
+        If sender.Tag IsNot Nothing Then CType(sender.Tag, Image).Dispose()
+        sender.Tag = sender.BackgroundImage
     End Sub
 
     Private Sub Editor_Load(sender As Object, e As EventArgs) Handles MyBase.Load

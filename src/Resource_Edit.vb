@@ -44,8 +44,8 @@ Public Class Resource_Edit
     Private Sub MainThemeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainThemeToolStripMenuItem.Click
         selection = "Theme.png" 'Process Theme.png
         resourceName.Text = "Main Theme.png" 'Set display text
-        ' Image.FromFile holds the file open for as long as the image is displayed, which an
-        ' editor saving over the same file may run into.
+        ' Image.FromFile holds the file open until the image is disposed, which
+        ' showFile_BackgroundImageChanged does once another image replaces it.
         showFile.BackgroundImage = Image.FromFile("Theme.png") 'Output the chosen file
         ' This must be set in step with selection, or Edit and View open the file in the wrong
         ' kind of program.
@@ -158,6 +158,15 @@ Public Class Resource_Edit
     End Sub
 
     ''' <summary>
+    ''' Disposes the image that the new one replaces, so a picked file is not held open while its
+    ''' editor saves over it.
+    ''' </summary>
+    Private Sub showFile_BackgroundImageChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showFile.BackgroundImageChanged
+        If showFile.Tag IsNot Nothing Then CType(showFile.Tag, Image).Dispose()
+        showFile.Tag = showFile.BackgroundImage
+    End Sub
+
+    ''' <summary>
     ''' Opens the editor with no file, so the user saves a new file in place of the old one.
     ''' </summary>
     Private Sub replaceNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles replaceNew.Click
@@ -204,14 +213,15 @@ Public Class Resource_Edit
 
     'Imput box to select preferred editor
     Private Sub ImageEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImageEditorToolStripMenuItem.Click
-        ' Cancel returns an empty string, and that is stored as the preference and later passed to
-        ' Process.Start.
-        My.Settings.imagePref = InputBox("Choose your default editor: ", "Image Preferences", "mspaint.exe") 'Set image pref to input
+        ' Cancel returns an empty string, which keeps the stored preference.
+        Dim chosen As String = InputBox("Choose your default editor: ", "Image Preferences", "mspaint.exe")
+        If chosen <> "" Then My.Settings.imagePref = chosen 'Set image pref to input
     End Sub
 
     Private Sub SoundEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundEditorToolStripMenuItem.Click
-        ' The default text is the same value the reset menu restores.
-        My.Settings.soundPref = InputBox("Choose your default editor: ", "Sound Preferences", "sndrec32.exe") 'Set sound pref to input
+        ' The default text is the same value the reset menu restores; Cancel keeps the preference.
+        Dim chosen As String = InputBox("Choose your default editor: ", "Sound Preferences", "sndrec32.exe")
+        If chosen <> "" Then My.Settings.soundPref = chosen 'Set sound pref to input
     End Sub
 
     'Play the file in question
@@ -220,17 +230,16 @@ Public Class Resource_Edit
         ' file type.
         If Stype = True Then 'If file is an image
             Try
-                ' Any failure is swallowed, so a missing file gives the user no message.
                 Process.Start("explorer.exe", selection) 'Open image file in the default viewer
             Catch ex As Exception
-
+                MessageBox.Show("Could not open the image viewer.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
             Try
-                ' Failures are swallowed here too, including a press before any file is picked.
+                ' A press before any file is picked fails here too and shows the message.
                 My.Computer.Audio.Play(selection, AudioPlayMode.Background) 'play audio in background
             Catch ex As Exception
-
+                MessageBox.Show("Could not play the sound.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub

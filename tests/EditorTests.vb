@@ -42,7 +42,7 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub SaveShowsItsMessageThenStoresThePickedFieldsNotWhatOpenRead()
+    Public Sub SaveShowsItsMessageThenKeepsWhatOpenReadWithThePicks()
         Settings.headType = 3
         Settings.legType = 2
         Settings.buddyName = "Zed"
@@ -53,8 +53,8 @@ Public Class EditorTests
         Answer("OK")
         editor.SaveToolStripMenuItem.PerformClick()
         Assert.Equal({"Buddy Creator"}, Dialogs)
-        Assert.Equal(New Object() {0, 3, 0}, New Object() {Settings.headType, Settings.bodyType, Settings.legType})
-        Assert.Null(Settings.buddyName)
+        Assert.Equal(New Object() {3, 3, 2}, New Object() {Settings.headType, Settings.bodyType, Settings.legType})
+        Assert.Equal("Zed", Settings.buddyName)
     End Sub
 
     <Fact>

@@ -29,8 +29,10 @@ Public Class ResourceEditTests
         resources.Show()
         For Each pick In {(resources.Head2ToolStripMenuItem, Settings.imagePref, "Head2.png"), (resources.Voice3ToolStripMenuItem, Settings.soundPref, "BuddyVoice3.wav")}
             pick.Item1.PerformClick()
+            Dim picked As Image = resources.showFile.BackgroundImage
             resources.startEdit.PerformClick()
             Assert.Equal(pick.Item3, Recorded(pick.Item2))
+            Assert.Throws(Of ArgumentException)(Function() picked.Width) ' disposed, so its file is free for the editor
             resources.replaceNew.PerformClick()
             Assert.Equal("", Recorded(pick.Item2))
         Next
@@ -68,6 +70,11 @@ Public Class ResourceEditTests
         Answer("OK", "gimp")
         resources.ImageEditorToolStripMenuItem.PerformClick()
         Answer("OK", "audacity")
+        resources.SoundEditorToolStripMenuItem.PerformClick()
+        Assert.Equal({"gimp", "audacity"}, {Settings.imagePref, Settings.soundPref})
+        Answer("Cancel")
+        resources.ImageEditorToolStripMenuItem.PerformClick()
+        Answer("Cancel")
         resources.SoundEditorToolStripMenuItem.PerformClick()
         Assert.Equal({"gimp", "audacity"}, {Settings.imagePref, Settings.soundPref})
         resources.PreferencesToolStripMenuItem1.PerformClick()
