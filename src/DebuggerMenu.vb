@@ -23,7 +23,7 @@ Public Class DebuggerMenu
 
 
     Private Sub setMovement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setMovement.Click
-        My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
+        If My.Settings.setSound = True Then My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
         My.Settings.xAmount = xAmount.Text
 
         My.Settings.yAmount = yAmount.Text
@@ -65,7 +65,7 @@ Public Class DebuggerMenu
 
     Private Sub applyMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles applyMain.Click
         'Checks what's ticked so it won't do something that's not ticked on start.
-        My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
+        If My.Settings.setSound = True Then My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
 
 
         If gravityCheck.Checked Then
@@ -182,7 +182,7 @@ Public Class DebuggerMenu
     End Sub
 
     Private Sub applyPhrases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles applyPhrases.Click
-        My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
+        If My.Settings.setSound = True Then My.Computer.Audio.Play(My.Resources.Hard_Bop, AudioPlayMode.Background)
 
         My.Settings.phrase1 = pText1.Text
         My.Settings.phrase2 = pText2.Text
@@ -237,7 +237,7 @@ Public Class DebuggerMenu
 
     Private Sub DebuggerMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        My.Computer.Audio.Play(My.Resources.BooWOOO_Beep_Noise, AudioPlayMode.Background)
+        If My.Settings.setSound = True Then My.Computer.Audio.Play(My.Resources.BooWOOO_Beep_Noise, AudioPlayMode.Background)
 
 
         If My.Settings.gravitySet = True Then

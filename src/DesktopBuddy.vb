@@ -215,7 +215,8 @@ Public Class DesktopBuddy
         ' Next's upper bound is exclusive, so this gives 500 to 1999 ms and rTask is 1 to 6.
         Dim rv As Integer = tm.Next(500, 2000)
 
-        Dim rAct As Random = New Random()
+        ' One generator for both picks: two made at once share their time seed.
+        Dim rAct As Random = tm
         Dim rTask As Integer = rAct.Next(1, 7)
 
         If My.Settings.smartAI = True Then

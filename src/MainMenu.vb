@@ -163,11 +163,10 @@ Public Class MainMenu
 
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         Try
-            ' This starts another copy by name. If the launch fails, the error is swallowed and
-            ' nothing is shown to the user.
+            ' This starts another copy by name; a failed launch shows the message.
             Process.Start("DesktopBuddyCreator")
         Catch ex As Exception
-            'else do nothing
+            MessageBox.Show("Could not start another Desktop Buddy Creator.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
