@@ -216,8 +216,7 @@ Public Class DesktopBuddy
         Dim rv As Integer = tm.Next(500, 2000)
 
         ' One generator for both picks: two made at once share their time seed.
-        Dim rAct As Random = tm
-        Dim rTask As Integer = rAct.Next(1, 7)
+        Dim rTask As Integer = tm.Next(1, 7)
 
         If My.Settings.smartAI = True Then
             Select Case rTask
