@@ -168,7 +168,6 @@ Public Class DebuggerMenu
     End Sub
 
     Private Sub setLimits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setLimits.Click
-        Dim default1 As Integer = 768
         Try
             My.Settings.boundaryLimit = InputBox("Enter the boundary limit(x value):", "Set Boundaries", "968")
         Catch ex As Exception
@@ -176,7 +175,7 @@ Public Class DebuggerMenu
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles close2.Click
+    Private Sub close2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles close2.Click
         Me.Hide()
 
     End Sub
